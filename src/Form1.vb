@@ -16,8 +16,9 @@ Public Class Form1
     ''' <summary>
     ''' Each digit label's Tag holds its digit. A display of "0" is replaced rather than appended
     ''' to, so no leading zero builds up.
+    ''' A quick second tap raises DoubleClick instead of Click, so it is handled too.
     ''' </summary>
-    Private Sub lbl7_Click(sender As Object, e As EventArgs) Handles lbl1.Click, lbl7.Click, lbl8.Click, lbl9.Click, lbl6.Click, lbl5.Click, lbl4.Click, lbl3.Click, lbl2.Click, lbl0.Click
+    Private Sub lbl7_Click(sender As Object, e As EventArgs) Handles lbl1.Click, lbl7.Click, lbl8.Click, lbl9.Click, lbl6.Click, lbl5.Click, lbl4.Click, lbl3.Click, lbl2.Click, lbl0.Click, lbl1.DoubleClick, lbl7.DoubleClick, lbl8.DoubleClick, lbl9.DoubleClick, lbl6.DoubleClick, lbl5.DoubleClick, lbl4.DoubleClick, lbl3.DoubleClick, lbl2.DoubleClick, lbl0.DoubleClick
         If lblDisplay.Text = "0" Then
             lblDisplay.Text = Format(sender.tag, "")
         Else

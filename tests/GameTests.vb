@@ -74,6 +74,9 @@ Public Class GameTests
         Click("btnTeam")
         Keys("0120")
         Assert.Equal("120", Text("lblDisplay"))
+        ' A quick second tap on the 0 just pressed raises DoubleClick in place of Click.
+        Raise(Find("lbl0"), "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal("1200", Text("lblDisplay"))
         Click("lblClear")
         Assert.Equal("0", Text("lblDisplay"))
         Keys("999999")
