@@ -18,7 +18,7 @@ Public Class Form1
     ''' to, so no leading zero builds up.
     ''' A quick second tap raises DoubleClick instead of Click, so it is handled too.
     ''' </summary>
-    Private Sub lbl7_Click(sender As Object, e As EventArgs) Handles lbl1.Click, lbl7.Click, lbl8.Click, lbl9.Click, lbl6.Click, lbl5.Click, lbl4.Click, lbl3.Click, lbl2.Click, lbl0.Click, lbl1.DoubleClick, lbl7.DoubleClick, lbl8.DoubleClick, lbl9.DoubleClick, lbl6.DoubleClick, lbl5.DoubleClick, lbl4.DoubleClick, lbl3.DoubleClick, lbl2.DoubleClick, lbl0.DoubleClick
+    Private Sub lblDigit_Click(sender As Object, e As EventArgs) Handles lbl1.Click, lbl7.Click, lbl8.Click, lbl9.Click, lbl6.Click, lbl5.Click, lbl4.Click, lbl3.Click, lbl2.Click, lbl0.Click, lbl1.DoubleClick, lbl7.DoubleClick, lbl8.DoubleClick, lbl9.DoubleClick, lbl6.DoubleClick, lbl5.DoubleClick, lbl4.DoubleClick, lbl3.DoubleClick, lbl2.DoubleClick, lbl0.DoubleClick
         If lblDisplay.Text = "0" Then
             lblDisplay.Text = Format(sender.tag, "")
         Else
@@ -39,7 +39,7 @@ Public Class Form1
         If MsgBox("Do you really want to finish?", vbYesNo, "End of program") = vbYes Then End
     End Sub
 
-    Private Sub lblQuestion1_Click(sender As Object, e As EventArgs) Handles lblQuestion14.Click, lblQuestion13.Click, lblQuestion12.Click, lblQuestion11.Click, lblQuestion10.Click, lblQuestion9.Click, lblQuestion8.Click, lblQuestion7.Click, lblQuestion6.Click, lblQuestion5.Click, lblQuestion4.Click, lblQuestion36.Click, lblQuestion35.Click, lblQuestion34.Click, lblQuestion33.Click, lblQuestion32.Click, lblQuestion31.Click, lblQuestion30.Click, lblQuestion3.Click, lblQuestion29.Click, lblQuestion28.Click, lblQuestion27.Click, lblQuestion26.Click, lblQuestion25.Click, lblQuestion24.Click, lblQuestion23.Click, lblQuestion22.Click, lblQuestion21.Click, lblQuestion20.Click, lblQuestion2.Click, lblQuestion19.Click, lblQuestion18.Click, lblQuestion17.Click, lblQuestion16.Click, lblQuestion15.Click, lblQuestion1.Click
+    Private Sub lblQuestion_Click(sender As Object, e As EventArgs) Handles lblQuestion14.Click, lblQuestion13.Click, lblQuestion12.Click, lblQuestion11.Click, lblQuestion10.Click, lblQuestion9.Click, lblQuestion8.Click, lblQuestion7.Click, lblQuestion6.Click, lblQuestion5.Click, lblQuestion4.Click, lblQuestion36.Click, lblQuestion35.Click, lblQuestion34.Click, lblQuestion33.Click, lblQuestion32.Click, lblQuestion31.Click, lblQuestion30.Click, lblQuestion3.Click, lblQuestion29.Click, lblQuestion28.Click, lblQuestion27.Click, lblQuestion26.Click, lblQuestion25.Click, lblQuestion24.Click, lblQuestion23.Click, lblQuestion22.Click, lblQuestion21.Click, lblQuestion20.Click, lblQuestion2.Click, lblQuestion19.Click, lblQuestion18.Click, lblQuestion17.Click, lblQuestion16.Click, lblQuestion15.Click, lblQuestion1.Click
         Timer1.Enabled = True
         gbxQuestions.Enabled = False
         gbxKeyboard.Enabled = True
@@ -113,17 +113,17 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub VScrollBar1_Scroll(sender As Object, e As ScrollEventArgs) Handles vsbTime.Scroll
+    Private Sub vsbTime_Scroll(sender As Object, e As ScrollEventArgs) Handles vsbTime.Scroll
         lblTimeDisplay.Text = Format(Val(vsbTime.Value), "")
         lblTime.Text = Format(Val(vsbTime.Value), "")
 
     End Sub
 
-    Private Sub vsbDifficulty_Scroll(sender As Object, e As ScrollEventArgs) Handles vsbLevel.Scroll
+    Private Sub vsbLevel_Scroll(sender As Object, e As ScrollEventArgs) Handles vsbLevel.Scroll
         lblLevelDisplay.Text = Format(Val(vsbLevel.Value), "")
     End Sub
 
-    Private Sub btnStart_Click_1(sender As Object, e As EventArgs) Handles btnStart.Click
+    Private Sub btnStart_Click(sender As Object, e As EventArgs) Handles btnStart.Click
         ' Settings are read once here and the settings panel is then hidden, so level and types
         ' stay fixed for the game.
         Randomize()
@@ -283,7 +283,7 @@ Public Class Form1
 2:      Loop While i < 37
     End Sub
 
-    Private Sub cbxAdd_CheckedChanged(sender As Object, e As EventArgs) Handles cbxSubtract.CheckedChanged, cbxPrimex.CheckedChanged, cbxPrime.CheckedChanged, cbxMultiply.CheckedChanged, cbxLCM.CheckedChanged, cbxHCF.CheckedChanged, cbxEquations.CheckedChanged, cbxDivide.CheckedChanged, cbxAdd.CheckedChanged
+    Private Sub cbxType_CheckedChanged(sender As Object, e As EventArgs) Handles cbxSubtract.CheckedChanged, cbxPrimex.CheckedChanged, cbxPrime.CheckedChanged, cbxMultiply.CheckedChanged, cbxLCM.CheckedChanged, cbxHCF.CheckedChanged, cbxEquations.CheckedChanged, cbxDivide.CheckedChanged, cbxAdd.CheckedChanged
         ' Rechecks Add whenever every box is cleared, so the generation loop always has a type it
         ' can produce.
         If cbxAdd.Checked = False And cbxSubtract.Checked = False And cbxMultiply.Checked = False And cbxDivide.Checked = False And cbxHCF.Checked = False And cbxLCM.Checked = False And cbxEquations.Checked = False And cbxPrime.Checked = False And cbxPrimex.Checked = False Then cbxAdd.Checked = True
