@@ -97,7 +97,7 @@ Partial Class Form1
         Me.cbxAdd = New System.Windows.Forms.CheckBox()
         Me.btnStart = New System.Windows.Forms.Button()
         Me.lblLevelDisplay = New System.Windows.Forms.Label()
-        Me.lblDifficultysetting = New System.Windows.Forms.Label()
+        Me.lblLevelSetting = New System.Windows.Forms.Label()
         Me.vsbLevel = New System.Windows.Forms.VScrollBar()
         Me.lblTimeDisplay = New System.Windows.Forms.Label()
         Me.lblTimeSetting = New System.Windows.Forms.Label()
@@ -955,7 +955,7 @@ Partial Class Form1
         Me.gbxSettings.Controls.Add(Me.cbxAdd)
         Me.gbxSettings.Controls.Add(Me.btnStart)
         Me.gbxSettings.Controls.Add(Me.lblLevelDisplay)
-        Me.gbxSettings.Controls.Add(Me.lblDifficultysetting)
+        Me.gbxSettings.Controls.Add(Me.lblLevelSetting)
         Me.gbxSettings.Controls.Add(Me.vsbLevel)
         Me.gbxSettings.Controls.Add(Me.lblTimeDisplay)
         Me.gbxSettings.Controls.Add(Me.lblTimeSetting)
@@ -1082,15 +1082,15 @@ Partial Class Form1
         Me.lblLevelDisplay.TabIndex = 12
         Me.lblLevelDisplay.Text = "1"
         '
-        'lblDifficultysetting
+        'lblLevelSetting
         '
-        Me.lblDifficultysetting.AutoSize = True
-        Me.lblDifficultysetting.Font = New System.Drawing.Font("Comic Sans MS", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblDifficultysetting.Location = New System.Drawing.Point(35, 124)
-        Me.lblDifficultysetting.Name = "lblDifficultysetting"
-        Me.lblDifficultysetting.Size = New System.Drawing.Size(73, 33)
-        Me.lblDifficultysetting.TabIndex = 11
-        Me.lblDifficultysetting.Text = "Level"
+        Me.lblLevelSetting.AutoSize = True
+        Me.lblLevelSetting.Font = New System.Drawing.Font("Comic Sans MS", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblLevelSetting.Location = New System.Drawing.Point(35, 124)
+        Me.lblLevelSetting.Name = "lblLevelSetting"
+        Me.lblLevelSetting.Size = New System.Drawing.Size(73, 33)
+        Me.lblLevelSetting.TabIndex = 11
+        Me.lblLevelSetting.Text = "Level"
         '
         'vsbLevel
         '
@@ -1236,7 +1236,7 @@ Partial Class Form1
     Friend WithEvents lblTimeDisplay As System.Windows.Forms.Label
     Friend WithEvents lblTimeSetting As System.Windows.Forms.Label
     Friend WithEvents vsbTime As System.Windows.Forms.VScrollBar
-    Friend WithEvents lblDifficultysetting As System.Windows.Forms.Label
+    Friend WithEvents lblLevelSetting As System.Windows.Forms.Label
     Friend WithEvents vsbLevel As System.Windows.Forms.VScrollBar
     Friend WithEvents lblLevelDisplay As System.Windows.Forms.Label
     Friend WithEvents btnStart As System.Windows.Forms.Button
