@@ -102,7 +102,7 @@ Partial Class Form1
         Me.lblTimeDisplay = New System.Windows.Forms.Label()
         Me.lblTimeSetting = New System.Windows.Forms.Label()
         Me.vsbTime = New System.Windows.Forms.VScrollBar()
-        Me.lblTimedOut = New System.Windows.Forms.Label()
+        Me.lblResult = New System.Windows.Forms.Label()
         Me.gbxKeyboard.SuspendLayout()
         Me.gbxActions.SuspendLayout()
         Me.gbxQuestions.SuspendLayout()
@@ -1134,15 +1134,15 @@ Partial Class Form1
         Me.vsbTime.TabIndex = 6
         Me.vsbTime.Value = 10
         '
-        'lblTimedOut
+        'lblResult
         '
-        Me.lblTimedOut.BackColor = System.Drawing.Color.Black
-        Me.lblTimedOut.Font = New System.Drawing.Font("Comic Sans MS", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTimedOut.ForeColor = System.Drawing.Color.Yellow
-        Me.lblTimedOut.Location = New System.Drawing.Point(841, 530)
-        Me.lblTimedOut.Name = "lblTimedOut"
-        Me.lblTimedOut.Size = New System.Drawing.Size(96, 79)
-        Me.lblTimedOut.TabIndex = 7
+        Me.lblResult.BackColor = System.Drawing.Color.Black
+        Me.lblResult.Font = New System.Drawing.Font("Comic Sans MS", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblResult.ForeColor = System.Drawing.Color.Yellow
+        Me.lblResult.Location = New System.Drawing.Point(841, 530)
+        Me.lblResult.Name = "lblResult"
+        Me.lblResult.Size = New System.Drawing.Size(96, 79)
+        Me.lblResult.TabIndex = 7
         '
         'Form1
         '
@@ -1150,7 +1150,7 @@ Partial Class Form1
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Black
         Me.ClientSize = New System.Drawing.Size(1284, 762)
-        Me.Controls.Add(Me.lblTimedOut)
+        Me.Controls.Add(Me.lblResult)
         Me.Controls.Add(Me.gbxSettings)
         Me.Controls.Add(Me.gbxDisplayQuestion)
         Me.Controls.Add(Me.gbxQuestions)
@@ -1244,7 +1244,7 @@ Partial Class Form1
     Friend WithEvents cbxMultiply As System.Windows.Forms.CheckBox
     Friend WithEvents cbxDivide As System.Windows.Forms.CheckBox
     Friend WithEvents cbxAdd As System.Windows.Forms.CheckBox
-    Friend WithEvents lblTimedOut As System.Windows.Forms.Label
+    Friend WithEvents lblResult As System.Windows.Forms.Label
     Friend WithEvents cbxLCM As System.Windows.Forms.CheckBox
     Friend WithEvents cbxHCF As System.Windows.Forms.CheckBox
     Friend WithEvents cbxEquations As System.Windows.Forms.CheckBox

@@ -76,9 +76,9 @@ Public Class Form1
                 Obj.BackColor = System.Drawing.Color.LightGreen
                 ' A claimed tile is disabled so it cannot be picked again.
                 Obj.Enabled = False
-                lblTimedOut.Text = "Correct"
+                lblResult.Text = "Correct"
             Else
-                lblTimedOut.Text = "Wrong"
+                lblResult.Text = "Wrong"
             End If
             Timer1.Enabled = False
             ' The countdown is reset to the slider value here and on timeout, so every question
@@ -88,7 +88,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnTeam_Click(sender As Object, e As EventArgs) Handles btnTeam.Click
-        lblTimedOut.Text = ""
+        lblResult.Text = ""
         gbxKeyboard.Enabled = True
         lblDisplay.Text = "0"
         lblDisplayQuestion.Text = ""
@@ -109,7 +109,7 @@ Public Class Form1
             gbxKeyboard.Enabled = False
             Timer1.Enabled = False
             lblTime.Text = Format(Val(vsbTime.Value), "")
-            lblTimedOut.Text = "Timed out"
+            lblResult.Text = "Timed out"
         End If
     End Sub
 

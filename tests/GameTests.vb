@@ -117,14 +117,14 @@ Public Class GameTests
         Click("lblQuestion1")
         Keys("1")
         Click("lblEquals")
-        Assert.Equal("Wrong", Text("lblTimedOut"))
+        Assert.Equal("Wrong", Text("lblResult"))
         TakeTurn("5")
         Assert.Equal("16", Text("lblQuestion1"))
         Click("lblQuestion1")
         Tick()
         Keys(CStr(Solve(Text("lblDisplayQuestion"))))
         Click("lblEquals")
-        Assert.Equal("Correct", Text("lblTimedOut"))
+        Assert.Equal("Correct", Text("lblResult"))
         Assert.Equal("5", Text("lblQuestion1"))
         Assert.Equal(Drawing.Color.LightGreen, Find("lblQuestion1").BackColor)
         Assert.False(Timer1.Enabled)
@@ -145,7 +145,7 @@ Public Class GameTests
             Assert.Equal(CStr(secondsLeft), Text("lblTime"))
         Next
         Tick()
-        Assert.Equal("Timed out", Text("lblTimedOut"))
+        Assert.Equal("Timed out", Text("lblResult"))
         Assert.False(Find("gbxKeyboard").Enabled)
         Assert.True(Find("btnTeam").Enabled)
         Assert.False(Timer1.Enabled)
@@ -179,7 +179,7 @@ Public Class GameTests
             Dim question = Text("lblDisplayQuestion")
             Keys(CStr(Solve(question)))
             Click("lblEquals")
-            Assert.True(Text("lblTimedOut") = "Correct", question)
+            Assert.True(Text("lblResult") = "Correct", question)
         Next
     End Sub
 
