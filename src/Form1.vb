@@ -5,8 +5,8 @@ Public Class Form1
     ''' </summary>
     Dim Questions(36) As String
     Dim Answers(36) As String
-    Dim a, b, x, i, j, k, LCM, HCF, locate As Integer
-    Dim Obj As System.Windows.Forms.Label
+    Dim a, b, x, i, j, k, LCM, HCF, ChosenIndex As Integer
+    Dim ChosenTile As System.Windows.Forms.Label
     Dim Team, R, S As Integer
     Dim ItsAPrime As Boolean
     Dim TotalOfPrimes As Integer
@@ -47,13 +47,13 @@ Public Class Form1
         lblDisplay.Text = "0"
         ' The chosen tile and its index are kept so lblEquals can score the answer and claim this
         ' tile.
-        Obj = sender
-        locate = sender.tag
+        ChosenTile = sender
+        ChosenIndex = sender.tag
     End Sub
 
     ''' <summary>
     ''' The keypad does two jobs. While btnTeam is enabled the entry is a team number, accepted only
-    ''' if it is 9 or less. Otherwise the entry is an answer to the tile stored in locate.
+    ''' if it is 9 or less. Otherwise the entry is an answer to the tile stored in ChosenIndex.
     ''' </summary>
     Private Sub lblEquals_Click(sender As Object, e As EventArgs) Handles lblEquals.Click
         If btnTeam.Enabled = True Then
@@ -71,11 +71,11 @@ Public Class Form1
             btnTeam.Enabled = True
             btnStart.Enabled = False
             gbxKeyboard.Enabled = False
-            If Val(lblDisplay.Text) = Val(Answers(locate)) Then
-                Obj.Text = Format(Team, "")
-                Obj.BackColor = System.Drawing.Color.LightGreen
+            If Val(lblDisplay.Text) = Val(Answers(ChosenIndex)) Then
+                ChosenTile.Text = Format(Team, "")
+                ChosenTile.BackColor = System.Drawing.Color.LightGreen
                 ' A claimed tile is disabled so it cannot be picked again.
-                Obj.Enabled = False
+                ChosenTile.Enabled = False
                 lblResult.Text = "Correct"
             Else
                 lblResult.Text = "Wrong"
