@@ -83,7 +83,7 @@ Public Class Form1
             Timer1.Enabled = False
             ' The countdown is reset to the slider value here and on timeout, so every question
             ' gets the full time.
-            lblTime.Text = Format(Val(vsbTime.Value), "")
+            lblTime.Text = Format(vsbTime.Value, "")
         End If
     End Sub
 
@@ -108,19 +108,19 @@ Public Class Form1
             btnStart.Enabled = False
             gbxKeyboard.Enabled = False
             Timer1.Enabled = False
-            lblTime.Text = Format(Val(vsbTime.Value), "")
+            lblTime.Text = Format(vsbTime.Value, "")
             lblResult.Text = "Timed out"
         End If
     End Sub
 
     Private Sub vsbTime_Scroll(sender As Object, e As ScrollEventArgs) Handles vsbTime.Scroll
-        lblTimeDisplay.Text = Format(Val(vsbTime.Value), "")
-        lblTime.Text = Format(Val(vsbTime.Value), "")
+        lblTimeDisplay.Text = Format(vsbTime.Value, "")
+        lblTime.Text = Format(vsbTime.Value, "")
 
     End Sub
 
     Private Sub vsbLevel_Scroll(sender As Object, e As ScrollEventArgs) Handles vsbLevel.Scroll
-        lblLevelDisplay.Text = Format(Val(vsbLevel.Value), "")
+        lblLevelDisplay.Text = Format(vsbLevel.Value, "")
     End Sub
 
     Private Sub btnStart_Click(sender As Object, e As EventArgs) Handles btnStart.Click
