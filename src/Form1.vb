@@ -5,7 +5,7 @@ Public Class Form1
     ''' </summary>
     Dim Questions(36) As String
     Dim Answers(36) As String
-    Dim a, b, x, i, j, k, LCM, HCF, ChosenIndex As Integer
+    Dim a, b, x, i, j, k, LCM, ChosenIndex As Integer
     Dim ChosenTile As System.Windows.Forms.Label
     Dim Team, R, S As Integer
     Dim ItsAPrime As Boolean
@@ -204,8 +204,7 @@ Public Class Form1
                 ' Pairs whose only common divisor is 1 set nothing, so they are retried.
                 For j = a To 2 Step -1
                     If a / j = Int(a / j) And b / j = Int(b / j) Then
-                        HCF = j
-                        Answers(i) = Format(HCF, "")
+                        Answers(i) = Format(j, "")
                         Questions(i) = "What is the HCF of " + Format(a, "") + " and " + Format(b, "")
                         QuestionGenerated = True
                         ' Jumps past the other types straight to the next slot.
